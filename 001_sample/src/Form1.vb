@@ -65,7 +65,7 @@ Public Class Form1
 
             Case "MySQL"
                 With ZDLL
-                    If .conectMySQL(MySVR, MyDBID, MyDBPW, MyDBP, MyConn, stErr, lngRecCont) = False Then
+                    If .conectMySQL(MySVR, MyDBP, MyDBID, MyDBPW, MyConn, stErr, lngRecCont) = False Then
                         MsgBox(lngRecCont & vbCr & stErr, vbInformation, Application.ProductName.ToString)
                         Exit Sub
                     End If

@@ -1,0 +1,111 @@
+Imports System.IO
+Imports MySql.Data.MySqlClient
+Imports zebra_net
+
+Public Class ComFncTests
+    Implements IDisposable
+
+    Private ReadOnly dir As String = Path.Combine(Path.GetTempPath(), "zebranet_" & Guid.NewGuid().ToString("N"))
+    Private ReadOnly zdll As New comFnc
+
+    Public Sub New()
+        Directory.CreateDirectory(dir)
+        zdll.appPth = dir
+        zdll.appNam = "sample"
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Directory.SetCurrentDirectory(Path.GetTempPath())
+        Directory.Delete(dir, True)
+    End Sub
+
+    Private Function ReadLog(pattern As String) As String
+        Return File.ReadAllText(Directory.GetFiles(Path.Combine(dir, "traceLog"), pattern).Single())
+    End Function
+
+    <Fact>
+    Public Sub IniLogDeletesOnlyLogsOlderThan14Days()
+        Dim traceLog = Path.Combine(dir, "traceLog")
+        Directory.CreateDirectory(traceLog)
+        Dim old = Today.AddDays(-15).ToString("yyyyMMdd") & "000000_pc.log"
+        Dim kept = Today.AddDays(-14).ToString("yyyyMMdd") & "000000_pc.log"
+        Dim other = Today.AddDays(-15).ToString("yyyyMMdd") & "_notes.txt"
+        For Each name In {old, kept, other}
+            File.WriteAllText(Path.Combine(traceLog, name), "")
+        Next
+
+        zdll.iniLog()
+
+        Assert.False(File.Exists(Path.Combine(traceLog, old)))
+        Assert.True(File.Exists(Path.Combine(traceLog, kept)))
+        Assert.True(File.Exists(Path.Combine(traceLog, other)))
+    End Sub
+
+    <Fact>
+    Public Sub WrtLogAndWrtErrLogWriteTheirLines()
+        zdll.iniLog()
+        zdll.wrtLog("job", "first" & vbNewLine & "line")
+        zdll.wrtErrLog("failing", "broken")
+
+        Dim pc = zdll.getMchNam()
+        Dim log = ReadLog("??????????????_" & pc & ".log").Split({vbNewLine}, StringSplitOptions.None)
+        Assert.Equal("sample", log(0))
+        Assert.Matches("^\d{8} \d{6},sample,job {27},first line$", log(1))
+        Assert.Matches("^\d{8} \d{6},sample,failing {23},broken$", log(2))
+        Assert.Equal("", log(3))
+        Dim errLog = ReadLog("??????????????_" & pc & "_ERR.log").Split({vbNewLine}, StringSplitOptions.None)
+        Assert.Matches("^\d{8} \d{6},sample,failing {13},broken$", errLog(3))
+    End Sub
+
+    <Fact>
+    Public Sub IniValueComesBackAndMissingKeyGivesEmpty()
+        Dim zdll As Object = CreateObject("comFnc_NET.comFnc")
+        zdll.appPth = dir
+        zdll.appNam = "sample"
+
+        Assert.NotEqual(0, zdll.setIniVal("DB", "server", "localhost"))
+        Assert.NotEqual(0, zdll.setIniVal("LOG", "server", "other"))
+        Assert.NotEqual(0, zdll.setIniVal("DB", "server", "db01"))
+
+        Assert.Equal("db01", zdll.getIniVal("DB", "server"))
+        Assert.Equal("other", zdll.getIniVal("log", "SERVER"))
+        Assert.Equal("", zdll.getIniVal("DB", "missing"))
+    End Sub
+
+    <Fact>
+    Public Sub MachineNameIsTheHostName()
+        Assert.Equal(Net.Dns.GetHostName(), zdll.getMchNam())
+    End Sub
+
+    <Fact>
+    Public Sub MySqlRowsAreRead()
+        Dim con As MySqlConnection = Nothing
+        Dim reader As MySqlDataReader = Nothing
+        Dim errMsg = "", errNmb = 0
+        zdll.iniLog()
+
+        Assert.True(zdll.conectMySQL("localhost", "zebranet", "zebra", "zebra_pw", con, errMsg, errNmb), errMsg)
+        zdll.dbLogMode = comFnc.eDbLogOutMode.errOnly
+        Assert.True(zdll.getMyRecSet(con, "SELECT * FROM テーブル名 ORDER BY id;", reader, errMsg, errNmb), errMsg)
+        Dim rows As New DataTable
+        rows.Load(reader)
+        con.Close()
+
+        Assert.Equal({"東京", "大阪"}, rows.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("名前"))))
+        Dim log = ReadLog("*.log")
+        Assert.Contains("zebranet接続", log)
+        Assert.DoesNotContain("getMyRecSet", log)
+    End Sub
+
+    <Fact>
+    Public Sub MySqlBadPasswordFailsWithTheErrorText()
+        Dim con As MySqlConnection = Nothing
+        Dim errMsg = "", errNmb = 0
+        zdll.iniLog()
+
+        Assert.False(zdll.conectMySQL("localhost", "zebranet", "zebra", "wrong", con, errMsg, errNmb))
+
+        Assert.Contains("Access denied", errMsg)
+        Assert.Contains("接続失敗　" & errNmb & ":" & errMsg, ReadLog("*_ERR.log"))
+    End Sub
+End Class
