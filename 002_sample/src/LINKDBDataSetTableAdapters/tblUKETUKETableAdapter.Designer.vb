@@ -9,6 +9,69 @@ Namespace LINKDBDataSetTableAdapters
     Partial Public Class tblUKETUKETableAdapter
         Inherits Global.System.ComponentModel.Component
         
+        Private _adapter As Global.System.Data.OleDb.OleDbDataAdapter
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private ReadOnly Property Adapter() As Global.System.Data.OleDb.OleDbDataAdapter
+            Get
+                If (Me._adapter Is Nothing) Then
+                    Me.InitAdapter
+                End If
+                Return Me._adapter
+            End Get
+        End Property
+        
+        '''<summary>
+        '''INSERT takes every column in table order. UPDATE takes every column in its SET, then the key
+        '''and, for each other column but the memo columns, the IsNull flag and the original value.
+        '''</summary>
+        Private Sub InitAdapter()
+            Dim table As Global.sample.LINKDBDataSet.tblUKETUKEDataTable = New Global.sample.LINKDBDataSet.tblUKETUKEDataTable()
+            Dim connection As Global.System.Data.OleDb.OleDbConnection = New Global.System.Data.OleDb.OleDbConnection(Global.sample.My.MySettings.Default.LINKDBConnectionString)
+            Dim key As Global.System.Data.DataColumn = table.PrimaryKey(0)
+            Dim names As New Global.System.Collections.Generic.List(Of String)()
+            Dim sets As New Global.System.Collections.Generic.List(Of String)()
+            Dim wheres As New Global.System.Collections.Generic.List(Of String)()
+            Me._adapter = New Global.System.Data.OleDb.OleDbDataAdapter()
+            Me._adapter.InsertCommand = New Global.System.Data.OleDb.OleDbCommand("", connection)
+            Me._adapter.UpdateCommand = New Global.System.Data.OleDb.OleDbCommand("", connection)
+            For Each column As Global.System.Data.DataColumn In table.Columns
+                names.Add("`" & column.ColumnName & "`")
+                sets.Add("`" & column.ColumnName & "` = ?")
+                Me._adapter.InsertCommand.Parameters.Add(Me.NewParameter(column, column.ColumnName, Global.System.Data.DataRowVersion.Current, false))
+                Me._adapter.UpdateCommand.Parameters.Add(Me.NewParameter(column, column.ColumnName, Global.System.Data.DataRowVersion.Current, false))
+            Next
+            wheres.Add("(`" & key.ColumnName & "` = ?)")
+            Me._adapter.UpdateCommand.Parameters.Add(Me.NewParameter(key, "Original_" & key.ColumnName, Global.System.Data.DataRowVersion.Original, false))
+            For Each column As Global.System.Data.DataColumn In table.Columns
+                If ((Not (column) Is key) AndAlso (column.MaxLength <> 536870910)) Then
+                    wheres.Add("((? = 1 AND `" & column.ColumnName & "` IS NULL) OR (`" & column.ColumnName & "` = ?))")
+                    Me._adapter.UpdateCommand.Parameters.Add(Me.NewParameter(column, "IsNull_" & column.ColumnName, Global.System.Data.DataRowVersion.Original, true))
+                    Me._adapter.UpdateCommand.Parameters.Add(Me.NewParameter(column, "Original_" & column.ColumnName, Global.System.Data.DataRowVersion.Original, false))
+                End If
+            Next
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO `tblUKETUKE` (" & String.Join(", ", names) & ") VALUES (" & String.Join(", ", names.ConvertAll(Function(name) "?")) & ")"
+            Me._adapter.UpdateCommand.CommandText = "UPDATE `tblUKETUKE` SET " & String.Join(", ", sets) & " WHERE (" & String.Join(" AND ", wheres) & ")"
+        End Sub
+        
+        '''<summary>
+        '''An IsNull flag is an Integer mapped to the column's null state; any other parameter takes
+        '''the OleDb type of the column's type.
+        '''</summary>
+        Private Function NewParameter(ByVal column As Global.System.Data.DataColumn, ByVal name As String, ByVal version As Global.System.Data.DataRowVersion, ByVal isNullFlag As Boolean) As Global.System.Data.OleDb.OleDbParameter
+            Dim type As Global.System.Data.OleDb.OleDbType = Global.System.Data.OleDb.OleDbType.VarWChar
+            If (isNullFlag OrElse (column.DataType Is GetType(Integer))) Then
+                type = Global.System.Data.OleDb.OleDbType.[Integer]
+            ElseIf (column.DataType Is GetType(Date)) Then
+                type = Global.System.Data.OleDb.OleDbType.[Date]
+            ElseIf (column.DataType Is GetType(Single)) Then
+                type = Global.System.Data.OleDb.OleDbType.[Single]
+            ElseIf (column.MaxLength = 536870910) Then
+                type = Global.System.Data.OleDb.OleDbType.LongVarWChar
+            End If
+            Return New Global.System.Data.OleDb.OleDbParameter(name, type, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), column.ColumnName, version, isNullFlag, Nothing)
+        End Function
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Insert, true)>  _
