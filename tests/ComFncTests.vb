@@ -1,4 +1,5 @@
 Imports System.IO
+Imports System.Data.SqlClient
 Imports MySql.Data.MySqlClient
 Imports zebra_net
 
@@ -107,5 +108,35 @@ Public Class ComFncTests
 
         Assert.Contains("Access denied", errMsg)
         Assert.Contains("接続失敗　" & errNmb & ":" & errMsg, ReadLog("*_ERR.log"))
+    End Sub
+
+    <Fact>
+    Public Sub SqlServerRowsAreRead()
+        Dim con As SqlConnection = Nothing
+        Dim reader As SqlDataReader = Nothing
+        Dim errMsg = "", errNmb = 0
+        zdll.iniLog()
+
+        Assert.True(zdll.conectMsSQL("(local)", "", "sa", "", con, errMsg, errNmb), errMsg)
+        Assert.True(zdll.getDataReader(con, "SELECT * FROM テーブル名 ORDER BY id;", reader, errMsg, errNmb), errMsg)
+        Dim rows As New DataTable
+        rows.Load(reader)
+        con.Close()
+
+        Assert.Equal({"札幌", "福岡"}, rows.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("名前"))))
+        Assert.True(IsDBNull(rows.Rows(0)("備考")))
+        Assert.Contains("getDataReader作成。SELECT * FROM テーブル名 ORDER BY id;", ReadLog("*.log"))
+    End Sub
+
+    <Fact>
+    Public Sub SqlServerBadPasswordFailsWithTheLoginError()
+        Dim con As SqlConnection = Nothing
+        Dim errMsg = "", errNmb = 0
+        zdll.iniLog()
+
+        Assert.False(zdll.conectMsSQL("(local)", "", "sa", "wrong", con, errMsg, errNmb))
+
+        Assert.Contains("Access denied for user 'sa'", errMsg)
+        Assert.Contains("接続失敗　" & errNmb & ":", ReadLog("*_ERR.log"))
     End Sub
 End Class
