@@ -71,6 +71,9 @@ Public Class ComFncTests
         Assert.Equal("db01", zdll.getIniVal("DB", "server"))
         Assert.Equal("other", zdll.getIniVal("log", "SERVER"))
         Assert.Equal("", zdll.getIniVal("DB", "missing"))
+        Assert.True(File.Exists(Path.Combine(dir, "sample.ini")))
+        zdll.setIniVal("DB", "long", New String("x"c, 300))
+        Assert.Equal(255, zdll.getIniVal("DB", "long").Length)
     End Sub
 
     <Fact>
@@ -96,6 +99,22 @@ Public Class ComFncTests
         Dim log = ReadLog("*.log")
         Assert.Contains("zebranet接続", log)
         Assert.DoesNotContain("getMyRecSet", log)
+    End Sub
+
+    <Fact>
+    Public Sub LimitRewritesTheQueryAndTheFailureIsLogged()
+        Dim con As MySqlConnection = Nothing
+        Dim reader As MySqlDataReader = Nothing
+        Dim errMsg = "", errNmb = 0
+        zdll.iniLog()
+        zdll.conectMySQL("localhost", "zebranet", "zebra", "zebra_pw", con, errMsg, errNmb)
+        zdll.lsLimit = True
+
+        Assert.False(zdll.getMyRecSet(con, "Select * From テーブル名;", reader, errMsg, errNmb))
+        con.Close()
+
+        Assert.Contains("near '100 * From", errMsg)
+        Assert.Contains("getMyRecSet作成エラー。" & errNmb & ":" & errMsg & " Select * From テーブル名;", ReadLog("*_ERR.log"))
     End Sub
 
     <Fact>
