@@ -30,14 +30,12 @@ Namespace LINKDBDataSetTableAdapters
             Dim connection As Global.System.Data.OleDb.OleDbConnection = New Global.System.Data.OleDb.OleDbConnection(Global.sample.My.MySettings.Default.LINKDBConnectionString)
             Dim key As Global.System.Data.DataColumn = table.PrimaryKey(0)
             Dim names As New Global.System.Collections.Generic.List(Of String)()
-            Dim sets As New Global.System.Collections.Generic.List(Of String)()
             Dim wheres As New Global.System.Collections.Generic.List(Of String)()
             Me._adapter = New Global.System.Data.OleDb.OleDbDataAdapter()
             Me._adapter.InsertCommand = New Global.System.Data.OleDb.OleDbCommand("", connection)
             Me._adapter.UpdateCommand = New Global.System.Data.OleDb.OleDbCommand("", connection)
             For Each column As Global.System.Data.DataColumn In table.Columns
                 names.Add("`" & column.ColumnName & "`")
-                sets.Add("`" & column.ColumnName & "` = ?")
                 Me._adapter.InsertCommand.Parameters.Add(Me.NewParameter(column, column.ColumnName, Global.System.Data.DataRowVersion.Current, false))
                 Me._adapter.UpdateCommand.Parameters.Add(Me.NewParameter(column, column.ColumnName, Global.System.Data.DataRowVersion.Current, false))
             Next
@@ -51,7 +49,7 @@ Namespace LINKDBDataSetTableAdapters
                 End If
             Next
             Me._adapter.InsertCommand.CommandText = "INSERT INTO `tblUKETUKE` (" & String.Join(", ", names) & ") VALUES (" & String.Join(", ", names.ConvertAll(Function(name) "?")) & ")"
-            Me._adapter.UpdateCommand.CommandText = "UPDATE `tblUKETUKE` SET " & String.Join(", ", sets) & " WHERE (" & String.Join(" AND ", wheres) & ")"
+            Me._adapter.UpdateCommand.CommandText = "UPDATE `tblUKETUKE` SET " & String.Join(", ", names.ConvertAll(Function(name) name & " = ?")) & " WHERE (" & String.Join(" AND ", wheres) & ")"
         End Sub
         
         '''<summary>
