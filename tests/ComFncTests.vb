@@ -64,11 +64,13 @@ Public Class ComFncTests
         zdll.appPth = dir
         zdll.appNam = "sample"
 
-        Assert.NotEqual(0, zdll.setIniVal("DB", "server", "localhost"))
-        Assert.NotEqual(0, zdll.setIniVal("LOG", "server", "other"))
-        Assert.NotEqual(0, zdll.setIniVal("DB", "server", "db01"))
+        Assert.Equal(1, zdll.setIniVal("DB", "server", "localhost"))
+        Assert.Equal(1, zdll.setIniVal("LOG", "server", "other"))
+        Assert.Equal(1, zdll.setIniVal("DB", "server", "db01"))
+        Assert.Equal(1, zdll.setIniVal("接続", "サーバー", "東京"))
 
         Assert.Equal("db01", zdll.getIniVal("DB", "server"))
+        Assert.Equal("東京", zdll.getIniVal("接続", "サーバー"))
         Assert.Equal("other", zdll.getIniVal("log", "SERVER"))
         Assert.Equal("", zdll.getIniVal("DB", "missing"))
         Assert.True(File.Exists(Path.Combine(dir, "sample.ini")))

@@ -10,13 +10,17 @@
 #include <strings.h>
 #include <unistd.h>
 
-/* Copies at most size - 1 characters and the terminator; returns the count copied. */
+/* Copies at most size - 1 bytes and the terminator, cutting a longer text at the last whole
+ * UTF-8 character; returns the count copied. */
 static int copy_out(char *buf, int size, const char *text, size_t len)
 {
     if (size <= 0)
         return 0;
-    if (len > (size_t)size - 1)
+    if (len > (size_t)size - 1) {
         len = (size_t)size - 1;
+        while (len > 0 && ((unsigned char)text[len] & 0xC0) == 0x80)
+            len--;
+    }
     memcpy(buf, text, len);
     buf[len] = '\0';
     return (int)len;
