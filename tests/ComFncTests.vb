@@ -16,6 +16,8 @@ Public Class ComFncTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        ' lsLimit is shared by every comFnc.
+        zdll.lsLimit = False
         Directory.SetCurrentDirectory(Path.GetTempPath())
         Directory.Delete(dir, True)
     End Sub
@@ -142,10 +144,15 @@ Public Class ComFncTests
         Assert.True(zdll.getDataReader(con, "SELECT * FROM テーブル名 ORDER BY id;", reader, errMsg, errNmb), errMsg)
         Dim rows As New DataTable
         rows.Load(reader)
+        zdll.lsLimit = True
+        Assert.True(zdll.getDataReader(con, "Select * From テーブル名 ORDER BY id;", reader, errMsg, errNmb), errMsg)
+        Dim limited As New DataTable
+        limited.Load(reader)
         con.Close()
 
         Assert.Equal({"札幌", "福岡"}, rows.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("名前"))))
         Assert.True(IsDBNull(rows.Rows(0)("備考")))
+        Assert.Equal({"札幌", "福岡"}, limited.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("名前"))))
         Assert.Contains("getDataReader作成。SELECT * FROM テーブル名 ORDER BY id;", ReadLog("*.log"))
     End Sub
 
