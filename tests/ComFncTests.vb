@@ -86,6 +86,11 @@ Public Class ComFncTests
     End Sub
 
     <Fact>
+    Public Sub OpenApplicationWithoutExitCheckReportsTheLaunch()
+        Assert.True(basJOB.OpenApplication("true", 1, False))
+    End Sub
+
+    <Fact>
     Public Sub MySqlRowsAreRead()
         Dim con As MySqlConnection = Nothing
         Dim reader As MySqlDataReader = Nothing

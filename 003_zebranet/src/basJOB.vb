@@ -183,6 +183,8 @@ Module basJOB
                 Loop
                 ' The handle from OpenProcess is closed once the exit code is known.
                 CloseHandle(lngHwnd)
+            Else
+                OpenApplication = True
             End If
         End If
         Exit Function
@@ -245,6 +247,8 @@ Catch_Exception:
                 Case WAIT_FAILED
                     ' if it happends (-1) then the aplication has produced a general fail
             End Select
+            CloseHandle(pi.hThread)
+            CloseHandle(pi.hProcess)
         End If
         Return Nothing
     End Function
