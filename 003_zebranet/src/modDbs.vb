@@ -179,12 +179,12 @@ errH:
         errNmb = 0
 
         ' The rewrite is plain, case-insensitive text replacement of the first match only. If
-        ' "distinct" appears anywhere in the string it wins over "select". For example, "SELECT
-        ' DISTINCT a FROM t" becomes "SELECT distinct top 100 a FROM t", and "Select a From t"
-        ' becomes "select top 100 a From t".
+        ' "distinct" directly follows the first "select" it wins over "select". For example,
+        ' "SELECT DISTINCT a FROM t" becomes "SELECT distinct top 100 a FROM t", and "Select a
+        ' From t" becomes "select top 100 a From t".
         If bolLimit Then
             If InStr(1, lpSQL, "select", CompareMethod.Text) Then
-                If InStr(1, lpSQL, "distinct", CompareMethod.Text) Then
+                If Mid(lpSQL, InStr(1, lpSQL, "select", CompareMethod.Text) + 6).TrimStart().StartsWith("distinct", StringComparison.OrdinalIgnoreCase) Then
                     lpSQL = Replace(lpSQL, "distinct", "distinct top 100", 1, 1, CompareMethod.Text)
                 Else
                     lpSQL = Replace(lpSQL, "select", "select top 100", 1, 1, CompareMethod.Text)
@@ -227,7 +227,7 @@ errH:
         If bolLimit Then
             If InStr(1, lpSQL, "select", CompareMethod.Text) Then
                 ' Same first-match text rewrite as in getRecSet.
-                If InStr(1, lpSQL, "distinct", CompareMethod.Text) Then
+                If Mid(lpSQL, InStr(1, lpSQL, "select", CompareMethod.Text) + 6).TrimStart().StartsWith("distinct", StringComparison.OrdinalIgnoreCase) Then
                     lpSQL = Replace(lpSQL, "distinct", "distinct top 100", 1, 1, CompareMethod.Text)
                 Else
                     lpSQL = Replace(lpSQL, "select", "select top 100", 1, 1, CompareMethod.Text)
@@ -265,7 +265,7 @@ errH:
 
         If bolLimit Then
             If InStr(1, lpSQL, "select", CompareMethod.Text) Then
-                If InStr(1, lpSQL, "distinct", CompareMethod.Text) Then
+                If Mid(lpSQL, InStr(1, lpSQL, "select", CompareMethod.Text) + 6).TrimStart().StartsWith("distinct", StringComparison.OrdinalIgnoreCase) Then
                     lpSQL = Replace(lpSQL, "distinct", "distinct top 100", 1, 1, CompareMethod.Text)
                 Else
                     lpSQL = Replace(lpSQL, "select", "select top 100", 1, 1, CompareMethod.Text)
@@ -307,7 +307,7 @@ errH:
 
         If bolLimit Then
             If InStr(1, lpSQL, "select", CompareMethod.Text) Then
-                If InStr(1, lpSQL, "distinct", CompareMethod.Text) Then
+                If Mid(lpSQL, InStr(1, lpSQL, "select", CompareMethod.Text) + 6).TrimStart().StartsWith("distinct", StringComparison.OrdinalIgnoreCase) Then
                     lpSQL = Replace(lpSQL, "distinct", "distinct top 100", 1, 1, CompareMethod.Text)
                 Else
                     lpSQL = Replace(lpSQL, "select", "select top 100", 1, 1, CompareMethod.Text)
