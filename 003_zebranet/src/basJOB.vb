@@ -92,7 +92,7 @@ Module basJOB
                                                      ByRef lpThreadAttributes As SECURITY_ATTRIBUTES, _
                                                      ByVal bInheritHandles As Integer, _
                                                      ByVal dwCreationFlags As Integer, _
-                                                     ByRef lpEnvironment As String, _
+                                                     ByVal lpEnvironment As String, _
                                                      ByVal lpCurrentDriectory As String, _
                                                      ByRef lpStartupInfo As STARTUPINFO, _
                                                      ByRef lpProcessInformation As _
