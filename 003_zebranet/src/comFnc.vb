@@ -78,17 +78,17 @@ Imports Microsoft.VisualBasic.Compatibility
 
     'ログ書き込み通常
     Public Sub wrtLog(ByRef strFncNam As String, ByRef strMsg As String)
-        Dim firstLogMsg As String
-        Dim logNam As String
+        Dim logMsg As String
+        Dim fncNam As String
 
         ' Line breaks become spaces so each entry stays on one comma-separated line.
-        firstLogMsg = Replace(strMsg, vbNewLine, " ")
+        logMsg = Replace(strMsg, vbNewLine, " ")
         ' Pads or cuts the name to exactly 30 characters to keep the columns aligned:
         ' getRecSet@ZebraDll_Net (22 characters) gets 8 trailing spaces.
-        logNam = Left(strFncNam & Space(30), 30)
+        fncNam = Left(strFncNam & Space(30), 30)
 
         ' In the VB6 format string, mm after hh means minutes and mm after yyyy means month.
-        outLog(modLog.logNam, VB6.Format(Now, "yyyymmdd hhmmss") & "," & prgNam & "," & logNam & "," & firstLogMsg)
+        outLog(modLog.logNam, VB6.Format(Now, "yyyymmdd hhmmss") & "," & prgNam & "," & fncNam & "," & logMsg)
     End Sub
     'ログ書き込みエラー
     Public Sub wrtErrLog(ByRef strFncNam As String, ByRef strMsg As String)
@@ -98,17 +98,17 @@ Imports Microsoft.VisualBasic.Compatibility
         'エラーログも取る
 
         Dim tmpErrLogNam As String
-        Dim tmpLogNam As String
-        Dim firstErrMsg As String
+        Dim tmpFncNam As String
+        Dim tmpErrMsg As String
 
         ' The error log pads the name to 20 characters, not 30 as in wrtLog.
-        tmpLogNam = Left(strFncNam & Space(20), 20)
-        firstErrMsg = Replace(strMsg, vbNewLine, " ")
+        tmpFncNam = Left(strFncNam & Space(20), 20)
+        tmpErrMsg = Replace(strMsg, vbNewLine, " ")
         ' The name changes every second, so errors within the same second get the same error-log
         ' name.
         tmpErrLogNam = VB6.Format(Now, "yyyymmddhhmmss") & "_" & pcNam & "_ERR"
 
-        outLog(tmpErrLogNam, VB6.Format(Now, "yyyymmdd hhmmss") & "," & prgNam & "," & tmpLogNam & "," & firstErrMsg)
+        outLog(tmpErrLogNam, VB6.Format(Now, "yyyymmdd hhmmss") & "," & prgNam & "," & tmpFncNam & "," & tmpErrMsg)
     End Sub
 
     '######################################################
@@ -247,7 +247,7 @@ Imports Microsoft.VisualBasic.Compatibility
 	''' Same logging scheme as execSQL, but success is a True result from modDbs; ADORS is filled by
 	''' modDbs.
 	''' </summary>
-	public function getRecSet(byRef acDB As OleDbConnection, _
+	Public Function getRecSet(ByRef acDB As OleDbConnection, _
             ByVal lpSQL As String, _
             ByRef ADORS As OleDbDataReader, _
             ByRef errMsg As String, _
@@ -271,7 +271,7 @@ Imports Microsoft.VisualBasic.Compatibility
 
         '通常ログ
         Select Case dbLogMod
-            Case eDbLogOutMode.nomal
+            Case eDbLogOutMode.Nomal
                 If res = True Then
                     wrtLog("getRecSet@ZebraDll_Net", tmpLog)
                 Else
@@ -316,7 +316,7 @@ Imports Microsoft.VisualBasic.Compatibility
 
         '通常ログ
         Select Case dbLogMod
-            Case eDbLogOutMode.nomal
+            Case eDbLogOutMode.Nomal
                 If res = True Then
                     wrtLog("getMyRecSet@ZebraDll_Net", tmpLog)
                 Else
@@ -337,7 +337,7 @@ Imports Microsoft.VisualBasic.Compatibility
     End Function
 
     'ＭｓＳql用 セット
-    public function getDataReader(byRef acDB As SqlConnection, _
+    Public Function getDataReader(ByRef acDB As SqlConnection, _
             ByVal lpSQL As String, _
             ByRef ADORS As SqlDataReader, _
             ByRef errMsg As String, _
@@ -361,7 +361,7 @@ Imports Microsoft.VisualBasic.Compatibility
 
         '通常ログ
         Select Case dbLogMod
-            Case eDbLogOutMode.nomal
+            Case eDbLogOutMode.Nomal
                 If res = True Then
                     wrtLog("getDataReader@ZebraDll_Net", tmpLog)
                 Else
@@ -383,7 +383,7 @@ Imports Microsoft.VisualBasic.Compatibility
 
     ' DataAdapter作成
     ' ADO直
-    public function getDatAdp(byRef acDB As OleDbConnection, _
+    Public Function getDatAdp(ByRef acDB As OleDbConnection, _
             ByVal lpSQL As String, _
             ByRef ADODA As OleDbDataAdapter, _
             ByRef errMsg As String, _
@@ -407,7 +407,7 @@ Imports Microsoft.VisualBasic.Compatibility
 
         '通常ログ
         Select Case dbLogMod
-            Case eDbLogOutMode.nomal
+            Case eDbLogOutMode.Nomal
                 If res = True Then
                     wrtLog("getDatAdp@ZebraDll_Net", tmpLog)
                 Else

@@ -3,7 +3,7 @@
 ''' Nomal on every call, even when the open then fails.
 ''' </summary>
 Module modDbs
-    Public dbLogMod As ComFnc.eDbLogOutMode
+    Public dbLogMod As comFnc.eDbLogOutMode
     Public bolLimit As Boolean
 
     '----->连接Access数据库 1
@@ -15,7 +15,7 @@ Module modDbs
         ' already holds the new, unopened connection.
         On Error GoTo errH
 
-        dbLogMod = ComFnc.eDbLogOutMode.Nomal
+        dbLogMod = comFnc.eDbLogOutMode.Nomal
 
         errMsg = ""
         errNmb = 0
@@ -45,7 +45,7 @@ errH:
 
         On Error GoTo errH
 
-        dbLogMod = ComFnc.eDbLogOutMode.Nomal
+        dbLogMod = comFnc.eDbLogOutMode.Nomal
 
         errMsg = ""
         errNmb = 0
@@ -76,9 +76,7 @@ errH:
 
         On Error GoTo errH
 
-        Dim bolEncode As Boolean = False
-
-        dbLogMod = ComFnc.eDbLogOutMode.Nomal
+        dbLogMod = comFnc.eDbLogOutMode.Nomal
 
         errMsg = ""
         errNmb = 0
@@ -108,11 +106,10 @@ errH:
                                 Optional ByRef errMsg As String = "", Optional ByRef errNmb As Integer = 0) As Boolean
 
         Dim lpCon As String = String.Empty
-        Dim bolEncode As Boolean = False
 
         On Error GoTo errH
 
-        dbLogMod = ComFnc.eDbLogOutMode.Nomal
+        dbLogMod = comFnc.eDbLogOutMode.Nomal
 
         errMsg = ""
         errNmb = 0
