@@ -53,12 +53,12 @@ Module basJOB
     Public Const STATUS_TIMEOUT As Int32 = &H102
 
     Public Const WAIT_TIMEOUT As Integer = &H102
-    Public Const WAIT_FAILED As Integer = CType(-1, Integer)
+    Public Const WAIT_FAILED As Integer = -1
 
     ''' <summary>
     ''' &amp;HFFFFFFFF as Integer is -1. Passed as a wait time it means wait forever.
     ''' </summary>
-    Public Const INFINITE As Integer = CType(&HFFFFFFFF, Integer)
+    Public Const INFINITE As Integer = &HFFFFFFFF
 
     ''' <summary>
     ''' These are Decimal, so the Select Case in Execute compares rc after widening. WAIT_ABANDONED
@@ -93,7 +93,7 @@ Module basJOB
                                                      ByVal bInheritHandles As Integer, _
                                                      ByVal dwCreationFlags As Integer, _
                                                      ByVal lpEnvironment As String, _
-                                                     ByVal lpCurrentDriectory As String, _
+                                                     ByVal lpCurrentDirectory As String, _
                                                      ByRef lpStartupInfo As STARTUPINFO, _
                                                      ByRef lpProcessInformation As _
                                                                     PROCESS_INFORMATION) As Integer
@@ -164,7 +164,7 @@ Module basJOB
         Else                        '等待应用程序结束。
             If blnCheckExitCode = True Then
                 Application.DoEvents()
-                lngHwnd = OpenProcess(PROCESS_QUERY_INFORMATION, CType(-1, Integer), lngProcessID)
+                lngHwnd = OpenProcess(PROCESS_QUERY_INFORMATION, -1, lngProcessID)
                 Do
                     '程序运行结果,True:正常；False:不正常
                     OpenApplication = GetExitCodeProcess(lngHwnd, lngExitCode)
@@ -210,7 +210,6 @@ Catch_Exception:
         Dim Linea_Comando As String
         Dim rc As Integer
         Dim waiterror As Integer
-        Dim Timeout As Integer
 
         Ejecutable = ExeFile
         If Len(CommandLine) > 0 Then
@@ -231,14 +230,12 @@ Catch_Exception:
 
         If (Retval <> 0) Then
             ' Do What Ever you want to, while the aplication is working
-            Timeout = -1
             ' Waits until the child first waits for input. A program without a message queue makes
             ' this return at once.
-            waiterror = WaitForInputIdle(pi.hProcess, Timeout)
-            Timeout = -1
+            waiterror = WaitForInputIdle(pi.hProcess, INFINITE)
             ' Blocks the calling thread with no DoEvents until the child exits, so the form does
             ' not repaint meanwhile.
-            rc = WaitForSingleObject(pi.hProcess, Timeout)
+            rc = WaitForSingleObject(pi.hProcess, INFINITE)
             Select Case (rc)
                 Case WAIT_OBJECT_0
                     ' if it happends (0) then the program has finished his execution
