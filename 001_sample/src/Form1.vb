@@ -26,7 +26,7 @@ Public Class Form1
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim stErr As String = ""
-        Dim lngRecCont As Long = 0
+        Dim lngErrNmb As Long = 0
         Dim objdR As OleDbDataReader = Nothing
         Dim objSdR As SqlDataReader = Nothing
         Dim objMyDr As MySql.Data.MySqlClient.MySqlDataReader = Nothing
@@ -54,10 +54,10 @@ Public Class Form1
         Select Case stDBT
             Case "MDB"
                 With ZDLL
-                    ' On failure the count and error are shown and the handler exits, so the later
-                    ' blocks never run without a connection.
-                    If .conectMDB(DBPW, stStPth + DBP, CURRENTDB, stErr, lngRecCont) = False Then
-                        MsgBox(lngRecCont & vbCr & stErr, vbInformation, Application.ProductName.ToString)
+                    ' On failure the error number and text are shown and the handler exits, so the
+                    ' later blocks never run without a connection.
+                    If .conectMDB(DBPW, stStPth + DBP, CURRENTDB, stErr, lngErrNmb) = False Then
+                        MsgBox(lngErrNmb & vbCr & stErr, vbInformation, Application.ProductName.ToString)
                         Exit Sub
                     End If
                 End With
@@ -65,8 +65,8 @@ Public Class Form1
 
             Case "MySQL"
                 With ZDLL
-                    If .conectMySQL(MySVR, MyDBP, MyDBID, MyDBPW, MyConn, stErr, lngRecCont) = False Then
-                        MsgBox(lngRecCont & vbCr & stErr, vbInformation, Application.ProductName.ToString)
+                    If .conectMySQL(MySVR, MyDBP, MyDBID, MyDBPW, MyConn, stErr, lngErrNmb) = False Then
+                        MsgBox(lngErrNmb & vbCr & stErr, vbInformation, Application.ProductName.ToString)
                         Exit Sub
                     End If
                     'Mysqlの場合はスキーマ名で指定しない場合にスキーマ名とテーブル名を明示する
@@ -75,8 +75,8 @@ Public Class Form1
 
             Case Is = "MsSQL"
                 With ZDLL
-                    If .conectMsSQL(MsSVR, MsCAT, MsDBID, MsDBPW, MsConn, stErr, lngRecCont) = False Then
-                        MsgBox(lngRecCont & vbCr & stErr, vbInformation, Application.ProductName.ToString)
+                    If .conectMsSQL(MsSVR, MsCAT, MsDBID, MsDBPW, MsConn, stErr, lngErrNmb) = False Then
+                        MsgBox(lngErrNmb & vbCr & stErr, vbInformation, Application.ProductName.ToString)
                         Exit Sub
                     End If
                     stSql = "SELECT * FROM テーブル名;"
@@ -84,8 +84,8 @@ Public Class Form1
 
             Case "ACCDB"
                 With ZDLL
-                    If .conectACCDB(DBPW, stStPth + DBP1, CURRENTDB, stErr, lngRecCont) = False Then
-                        MsgBox(lngRecCont & vbCr & stErr, vbInformation, Application.ProductName.ToString)
+                    If .conectACCDB(DBPW, stStPth + DBP1, CURRENTDB, stErr, lngErrNmb) = False Then
+                        MsgBox(lngErrNmb & vbCr & stErr, vbInformation, Application.ProductName.ToString)
                         Exit Sub
                     End If
                 End With
@@ -97,22 +97,22 @@ Public Class Form1
         Select Case stDBT
             Case "MDB", "ACCDB"
                 With ZDLL
-                    If .getRecSet(CURRENTDB, stSql, objdR, stErr, lngRecCont) = False Then
-                        MsgBox(lngRecCont & vbCr & stErr, vbInformation, Application.ProductName.ToString)
+                    If .getRecSet(CURRENTDB, stSql, objdR, stErr, lngErrNmb) = False Then
+                        MsgBox(lngErrNmb & vbCr & stErr, vbInformation, Application.ProductName.ToString)
                         Exit Sub
                     End If
                 End With
             Case "MySQL"
                 With ZDLL
-                    If .getMyRecSet(MyConn, stSql, objMyDr, stErr, lngRecCont) = False Then
-                        MsgBox(lngRecCont & vbCr & stErr, vbInformation, Application.ProductName.ToString)
+                    If .getMyRecSet(MyConn, stSql, objMyDr, stErr, lngErrNmb) = False Then
+                        MsgBox(lngErrNmb & vbCr & stErr, vbInformation, Application.ProductName.ToString)
                         Exit Sub
                     End If
                 End With
             Case "MsSQL"
                 With ZDLL
-                    If .getDataReader(MsConn, stSql, objSdR, stErr, lngRecCont) = False Then
-                        MsgBox(lngRecCont & vbCr & stErr, vbInformation, Application.ProductName.ToString)
+                    If .getDataReader(MsConn, stSql, objSdR, stErr, lngErrNmb) = False Then
+                        MsgBox(lngErrNmb & vbCr & stErr, vbInformation, Application.ProductName.ToString)
                         Exit Sub
                     End If
                 End With
